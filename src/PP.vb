@@ -50,9 +50,9 @@ Public Class PP
 
     Private Sub PP_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' These use the outer window size, frame included; the height margin matches the one used
-        ' when details are hidden.
+        ' by mImageDetails_Click for the details shown or hidden.
         PB.Width = Me.Width - 8
-        PB.Height = Me.Height - 70
+        PB.Height = Me.Height - If(mImageDetails.Checked, 142, 70)
     End Sub
 
     Private Sub mSN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mSN.Click
@@ -96,10 +96,7 @@ Public Class PP
 
     Private Sub mBackColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mBackColor.Click
         With Me.ColorDlg
-            ' The dialog result is ignored; on Cancel, Color keeps its last value and is applied
-            ' again.
-            .ShowDialog()
-            PB.BackColor = .Color
+            If .ShowDialog() = DialogResult.OK Then PB.BackColor = .Color
         End With
     End Sub
 
