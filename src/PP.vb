@@ -19,12 +19,15 @@ Public Class PP
         With Me.OpenDlg
             .Title = "PixelPerfect - Open Picture Dialog..."
             .Filter = "All Pictures (*.jpg,*.gif,*.png,*.bmp) |*.jpg;*.gif;*.png;*.bmp"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             ' From here to the end of the procedure, any line that fails is skipped and the next
-            ' one runs, so a cancelled dialog or an unreadable file shows no message.
+            ' one runs; a file that can't be read is reported and the picture shown stays.
             On Error Resume Next
-            ' FromFile keeps the file locked while the image is in use.
+            Dim Old As Image = PB.Image
+            ' FromFile keeps the file locked while the image is in use, so the one replaced is released.
             PB.Image = Image.FromFile(.FileName)
+            If Err.Number <> 0 Then MsgBox(.FileName + vbCrLf + Err.Description, MsgBoxStyle.Exclamation, "PixelPerfect 2004") : Exit Sub
+            If Not Old Is Nothing Then Old.Dispose()
             SB.Panels(0).Text = .FileName.ToString
             lHorizRes.Text = PB.Image.HorizontalResolution.ToString
             lVertRes.Text = PB.Image.VerticalResolution.ToString
@@ -87,9 +90,12 @@ Public Class PP
         With Me.OpenDlg
             .Title = "PixelPerfect - Open Background Dialog..."
             .Filter = "All Pictures (*.jpg,*.gif,*.png,*.bmp) |*.jpg;*.gif;*.png;*.bmp"
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             On Error Resume Next
+            Dim Old As Image = PB.BackgroundImage
             PB.BackgroundImage = Image.FromFile(.FileName)
+            If Err.Number <> 0 Then MsgBox(.FileName + vbCrLf + Err.Description, MsgBoxStyle.Exclamation, "PixelPerfect 2004") : Exit Sub
+            If Not Old Is Nothing Then Old.Dispose()
         End With
 
     End Sub
