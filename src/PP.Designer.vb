@@ -1,7 +1,7 @@
 Partial Class PP
     Inherits System.Windows.Forms.Form
 
-    'Form ovveride dispose to clean up the component list.
+    'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
             If Not (components Is Nothing) Then

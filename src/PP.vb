@@ -8,7 +8,7 @@ Public Class PP
     End Sub
 
     Public Sub New()
-        MyBase.new()
+        MyBase.New()
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
