@@ -28,7 +28,7 @@ Public Class PP
             PB.Image = Image.FromFile(.FileName)
             If Err.Number <> 0 Then MsgBox(.FileName + vbCrLf + Err.Description, MsgBoxStyle.Exclamation, "PixelPerfect 2004") : Exit Sub
             If Not Old Is Nothing Then Old.Dispose()
-            SB.Panels(0).Text = .FileName.ToString
+            SB.Panels(0).Text = .FileName
             lHorizRes.Text = PB.Image.HorizontalResolution.ToString
             lVertRes.Text = PB.Image.VerticalResolution.ToString
 
@@ -39,7 +39,7 @@ Public Class PP
             Dim FI As New System.IO.FileInfo(.FileName)
             ' Length is in bytes.
             lFileSize.Text = FI.Length.ToString
-            lFileName.Text = FI.Name.ToString
+            lFileName.Text = FI.Name
 
         End With
     End Sub
